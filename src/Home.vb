@@ -23,8 +23,8 @@ Public Class Home
 
         txt_TableName.Text = Between(txt_SQL.Text, "INTO", "(").ToString.Trim
 
-        ' RemoveAfterChar also drops the character just before the first ")", so " )" is appended
-        ' to give Between a closing mark to stop at.
+        ' RemoveAfterChar drops the first ")" and all after it, so " )" is appended to give
+        ' Between a closing mark to stop at.
         Dim Sql_End As String = RemoveAfterChar(txt_SQL.Text, ")") & " )"
         Dim Columns As String = Between(Sql_End, "(", ")")
 
@@ -89,7 +89,7 @@ Public Class Home
             setString = setString.Substring(0, setString.Length - 5) 'النهاية
             ' Cutting at the last comma drops the final column from the SET list; that column
             ' becomes the WHERE key. For a, b, id the SET covers a and b, matched on id.
-            setString = setString.Remove(setString.LastIndexOf(","))
+            setString = setString.Remove(setString.LastIndexOf(",")) & del
 
 
             SQL = Parameters.Replace(", ", " & " & del & "','" & del & " & ")
@@ -116,9 +116,8 @@ Public Class Home
     End Sub
 
     Public Function RemoveAfterChar(ByVal txt As String, ByVal value As String) As String
-        ' Keeps the text before the character that precedes the first match; throws when value is
-        ' missing or at position 0.
-        Dim end_at As Integer = txt.IndexOf(value) - 1
+        ' Keeps the text before the first match; throws when value is missing.
+        Dim end_at As Integer = txt.IndexOf(value)
         Dim NewText As String = txt.Substring(0, end_at)
         Return NewText
     End Function
