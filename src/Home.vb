@@ -13,6 +13,11 @@ Public Class Home
             MessageBox.Show("field (SQL) is empty...", "ERROR!", MessageBoxButtons.OK, MessageBoxIcon.Hand)
             Exit Sub
         End If
+        ' Insert needs a column; Update needs one to set and the last one as its WHERE key.
+        If list_RemoveColumn.Items.Count <= comb_QueryType.SelectedIndex Then
+            MessageBox.Show("field (Columns Remove) has too few columns...", "ERROR!", MessageBoxButtons.OK, MessageBoxIcon.Hand)
+            Exit Sub
+        End If
         Convert()
     End Sub
     Private Sub txt_SQL_TextChanged(sender As Object, e As EventArgs) Handles txt_SQL.TextChanged
@@ -21,7 +26,8 @@ Public Class Home
         On Error Resume Next
         list_RemoveColumn.Items.Clear()
 
-        txt_TableName.Text = Between(txt_SQL.Text, "INTO", "(").ToString.Trim
+        ' Only the text before the first "(" is searched, so a VALUES list is not read as the name.
+        txt_TableName.Text = Between(Before(txt_SQL.Text, "(") & "(", "INTO", "(").ToString.Trim
 
         ' RemoveAfterChar drops the first ")" and all after it, so " )" is appended to give
         ' Between a closing mark to stop at.
@@ -60,8 +66,7 @@ Public Class Home
 
         ' Index 0 is Insert and 1 is Update, matching the order of the combo items.
         If comb_QueryType.SelectedIndex = 0 Then
-            ' Removes the trailing ", "; with no columns left, LastIndexOf gives -1 and Remove
-            ' throws.
+            ' Removes the trailing ", ".
             Parameters = Parameters.Remove(Parameters.LastIndexOf(","))
             ' For columns a, b this builds ('" & a & "','" & b & "'), which quotes each value in
             ' single quotes inside the VBA string.

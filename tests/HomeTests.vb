@@ -63,6 +63,10 @@ Public Class HomeTests
         Ctl("txt_SQL").Text = "INSERT INTO Customers ( Name, City )"
         Assert.Equal({"Name", "City"}, Columns)
 
+        Ctl("txt_SQL").Text = Customers & " VALUES ('Ann', 'Rome', 1)"
+        Assert.Equal("Customers", Ctl("txt_TableName").Text)
+        Assert.Equal({"Name", "City", "Id"}, Columns)
+
         Ctl("txt_SQL").Text = "INSERT INTO Cust"
         Assert.Equal("", Ctl("txt_TableName").Text)
     End Sub
