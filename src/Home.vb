@@ -34,8 +34,7 @@ Public Class Home
         Dim Sql_End As String = RemoveAfterChar(txt_SQL.Text, ")") & " )"
         Dim Columns As String = Between(Sql_End, "(", ")")
 
-        Dim TmpArray As String = Columns
-        Dim ItemArray As String() = TmpArray.Split(","c)
+        Dim ItemArray As String() = Columns.Split(","c)
         For Each data As String In ItemArray
             list_RemoveColumn.Items.Add(data.Trim)
         Next
@@ -123,13 +122,11 @@ Public Class Home
     Public Function RemoveAfterChar(ByVal txt As String, ByVal value As String) As String
         ' Keeps the text before the first match; throws when value is missing.
         Dim end_at As Integer = txt.IndexOf(value)
-        Dim NewText As String = txt.Substring(0, end_at)
-        Return NewText
+        Return txt.Substring(0, end_at)
     End Function
 
     Public Function RemoveBeforeChar(ByVal txt As String, ByVal value As String) As String
-        Dim NewText As String = txt.Substring(txt.IndexOf(value) + 1)
-        Return NewText
+        Return txt.Substring(txt.IndexOf(value) + 1)
     End Function
 
     ''' <summary>
