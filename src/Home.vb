@@ -27,7 +27,7 @@ Public Class Home
         list_RemoveColumn.Items.Clear()
 
         ' Only the text before the first "(" is searched, so a VALUES list is not read as the name.
-        txt_TableName.Text = Between(Before(txt_SQL.Text, "(") & "(", "INTO", "(").ToString.Trim
+        txt_TableName.Text = Between(Before(txt_SQL.Text, "(") & "(", "INTO", "(").Trim
 
         ' RemoveAfterChar drops the first ")" and all after it, so " )" is appended to give
         ' Between a closing mark to stop at.
